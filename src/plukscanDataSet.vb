@@ -1,0 +1,2 @@
+Partial Class plukscanDataSet
+End Class
