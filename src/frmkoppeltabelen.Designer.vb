@@ -43,11 +43,11 @@ Partial Class frmkoppeltabelen
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.TabPerc_afdBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
-        Me.TabPerc_afdDataGridView = New System.Windows.Forms.DataGridView()
+        Me.TabPerc_afdDataGridView = New plukscan2011.gegevensraster()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.TabwerkDataGridView = New System.Windows.Forms.DataGridView()
+        Me.TabwerkDataGridView = New plukscan2011.gegevensraster()
         Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
@@ -55,7 +55,7 @@ Partial Class frmkoppeltabelen
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.TabfustDataGridView = New System.Windows.Forms.DataGridView()
+        Me.TabfustDataGridView = New plukscan2011.gegevensraster()
         Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -459,16 +459,16 @@ Partial Class frmkoppeltabelen
     Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents TabPerc_afdBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
-    Friend WithEvents TabPerc_afdDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPerc_afdDataGridView As plukscan2011.gegevensraster
     Friend WithEvents TabwerkTableAdapter As plukscanDataSetTableAdapters.tabwerkTableAdapter
     Friend WithEvents TabwerkBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TabwerkDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabwerkDataGridView As plukscan2011.gegevensraster
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents TabfustBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TabfustTableAdapter As plukscan2011.plukscanDataSetTableAdapters.tabfustTableAdapter
-    Friend WithEvents TabfustDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabfustDataGridView As plukscan2011.gegevensraster
     Friend WithEvents butbarcodesmederwerkersafdrukken As System.Windows.Forms.Button
     Friend WithEvents Butbarcodeafdrukkenkoppeltabellen As System.Windows.Forms.Button
     Friend WithEvents Butafsluiten As System.Windows.Forms.Button

@@ -46,7 +46,7 @@ Partial Class frmmain
         Me.Butberekentijd = New System.Windows.Forms.Button()
         Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
         Me.HelpProvider1 = New System.Windows.Forms.HelpProvider()
-        Me.PlukscanDataGridView = New System.Windows.Forms.DataGridView()
+        Me.PlukscanDataGridView = New plukscan2011.gegevensraster()
         Me.TellerDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DatumtijdDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.PercafdIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
@@ -196,7 +196,7 @@ Partial Class frmmain
         '
         'butkgperuur
         '
-        Me.butkgperuur.Image = My.Resources.Resources.graph
+        Me.butkgperuur.Image = My.Resources.Resourceplukscan.graph
         Me.butkgperuur.Location = New System.Drawing.Point(559, 15)
         Me.butkgperuur.Name = "butkgperuur"
         Me.butkgperuur.Size = New System.Drawing.Size(72, 77)
@@ -679,7 +679,7 @@ Partial Class frmmain
     Friend WithEvents butoverzichtperfust As System.Windows.Forms.Button
     Friend WithEvents Butoverzichtperrij As System.Windows.Forms.Button
     Friend WithEvents Butopslaanals As System.Windows.Forms.Button
-    Friend WithEvents PlukscanDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents PlukscanDataGridView As plukscan2011.gegevensraster
     Friend WithEvents TabPercafdBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TabPerc_afdTableAdapter As plukscan2011.plukscanDataSetTableAdapters.tabPerc_afdTableAdapter
     Friend WithEvents TabwerkBindingSource As System.Windows.Forms.BindingSource

@@ -1,0 +1,62 @@
+#!/usr/bin/env bash
+# Plukscan on Linux. Installs what it needs, builds, lays out the program folder as on Windows and
+# starts the program there with Mono:
+#   ./plukscan.sh        builds and starts Plukscan
+#   ./plukscan.sh test   builds and runs the tests
+# The program folder is src/bin/Debug/net48. Its folder "C:" stands for the C: drive, so
+# C:\plukscan is <program folder>/C:/plukscan, with plukscan.mdb and AG_load.exe.
+set -euo pipefail
+root=$(cd "$(dirname "$0")" && pwd)
+prog="$root/src/bin/Debug/net48"
+
+# Debian's packages: Mono, SQLite, a display, the printer, the help viewer and the Dutch locale.
+pakketten="mono-complete libmono-sqlite4.0-cil sqlite3 xvfb cups printer-driver-cups-pdf xchm locales"
+ontbreekt=$(for p in $pakketten; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
+if [ -n "$ontbreekt" ]; then
+  apt-get update
+  DEBIAN_FRONTEND=noninteractive apt-get install -y $ontbreekt
+fi
+if ! locale -a | grep -qx 'nl_NL.utf8'; then
+  sed -i 's/^# *nl_NL.UTF-8/nl_NL.UTF-8/' /etc/locale.gen
+  locale-gen >/dev/null
+fi
+
+# Xvfb where there is no display.
+if [ -z "${DISPLAY:-}" ]; then
+  export DISPLAY=:99
+  if [ ! -S /tmp/.X11-unix/X99 ]; then
+    Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+    sleep 2
+  fi
+fi
+
+# The printer: CUPS with the cups-pdf printer as default, which writes PDFs into ~/PDF.
+pgrep -x cupsd >/dev/null || { cupsd; sleep 1; }
+lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd
+lpadmin -d PDF
+
+# The scanner's cradle on COM1, as Windows lists it under HKLM\HARDWARE\DEVICEMAP\SERIALCOMM.
+sleutel=/etc/mono/registry/LocalMachine/hardware/devicemap/serialcomm
+mkdir -p "$sleutel"
+printf '<values>\n<value name="\\Device\\Serial0" type="string">COM1</value>\n</values>\n' > "$sleutel/values.xml"
+
+# Build, then the C: folder with the database and the scanner program loader.
+dotnet build "$root/src/plukscan2011.vbproj" -nologo -v q
+dotnet build "$root/stubs/registratieserver/registratieserver.vbproj" -nologo -v q
+mkdir -p "$prog/C:/plukscan"
+[ -f "$prog/C:/plukscan/plukscan.mdb" ] || sqlite3 "$prog/C:/plukscan/plukscan.mdb" < "$root/src/plukscan.sql"
+cp "$prog/AG_load.exe" "$prog/C:/plukscan/"
+
+# The registration server's stand-in on this machine's loopback address.
+if ! pgrep -f registratieserver.exe >/dev/null; then
+  mono "$root/stubs/registratieserver/bin/Debug/net48/registratieserver.exe" >/dev/null 2>&1 &
+fi
+
+export MONO_IOMAP=all LANG=nl_NL.UTF-8 MONO_HELP_VIEWER=xchm
+if [ "${1:-}" = test ]; then
+  dotnet build "$root/tests/plukscan2011.Tests.vbproj" -nologo -v q
+  cd "$root/tests/bin/Debug/net48"
+  exec mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" plukscan2011.Tests.dll -parallel none
+fi
+cd "$prog"
+exec mono plukscan2011.exe

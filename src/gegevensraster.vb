@@ -1,0 +1,122 @@
+''' <summary>
+''' The grid of the program's tables: a DataGridView whose new row, on Mono, becomes a row of its list
+''' as on Windows. Mono's own grid starts that row while it still counts it as its new row, so moving
+''' to the next cell cancels it or commits it empty, which the table refuses; it starts one too when a
+''' list it is bound to was just filled, so it never shows the filled rows; it shows a committed new
+''' row twice; and its combo box cells neither show the DisplayMember of their value nor store the
+''' ValueMember of the item chosen.
+''' </summary>
+Public Class gegevensraster
+    Inherits DataGridView
+
+    Private ReadOnly opMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+    Private opnieuwOpbouwen As Boolean
+    Private nieuweCel As New Point(-1, -1)
+
+    Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+        Dim lijst As BindingSource = TryCast(DataSource, BindingSource)
+        If Not opMono OrElse lijst Is Nothing Then
+            MyBase.OnUserAddedRow(e)
+        ElseIf lijst.Count = Rows.Count - 1 Then
+            ' When the list holds rows the grid has not shown yet, the grid rebuilds its rows next.
+            ' The cell moves to the started row once the grid has finished entering its new row.
+            Dim kolom As Integer = Math.Max(CurrentCellAddress.X, 0)
+            lijst.AddNew()
+            nieuweCel = New Point(kolom, lijst.Count - 1)
+            AddHandler Application.Idle, AddressOf Bijwerken
+        End If
+    End Sub
+
+    Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+        MyBase.OnDataSourceChanged(e)
+        Dim lijst As BindingSource = TryCast(DataSource, BindingSource)
+        If opMono AndAlso lijst IsNot Nothing Then AddHandler lijst.ListChanged, AddressOf LijstGewijzigd
+    End Sub
+
+    ''' <summary>
+    ''' A row added to the list that leaves the grid with more rows than the list has is a committed
+    ''' new row shown twice: the grid builds its rows again from the list.
+    ''' </summary>
+    Private Sub LijstGewijzigd(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Rows.Count - 1 > CType(sender, BindingSource).Count Then
+            opnieuwOpbouwen = True
+            AddHandler Application.Idle, AddressOf Bijwerken
+        End If
+    End Sub
+
+    ''' <summary>Builds the rows again where needed, then moves to a started row.</summary>
+    Private Sub Bijwerken(ByVal sender As Object, ByVal e As EventArgs)
+        RemoveHandler Application.Idle, AddressOf Bijwerken
+        If opnieuwOpbouwen Then
+            opnieuwOpbouwen = False
+            CType(DataSource, BindingSource).ResetBindings(False)
+        End If
+        If nieuweCel.Y >= 0 AndAlso nieuweCel.Y < Rows.Count Then CurrentCell = Rows(nieuweCel.Y).Cells(nieuweCel.X)
+        nieuweCel = New Point(-1, -1)
+    End Sub
+
+    ''' <summary>
+    ''' A new row that still misses a value it needs is not committed when the cell moves on, as
+    ''' Windows starts no row before something is typed in it: the cell stays in it when it is to move
+    ''' down, and the row is dropped when the cell moves up to the rows above.
+    ''' </summary>
+    Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        Dim rij As DataRowView = If(rowIndex <> CurrentCellAddress.Y, OnvolledigeNieuweRij(), Nothing)
+        If rij IsNot Nothing Then
+            If rowIndex > CurrentCellAddress.Y Then Return False
+            rij.CancelEdit()
+        End If
+        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+    End Function
+
+    ''' <summary>Such a row is dropped too when the grid loses the focus.</summary>
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        Dim rij As DataRowView = OnvolledigeNieuweRij()
+        If rij IsNot Nothing Then rij.CancelEdit()
+        MyBase.OnLeave(e)
+    End Sub
+
+    ''' <summary>The current row, on Mono, when it is a new row that misses a value it needs.</summary>
+    Private Function OnvolledigeNieuweRij() As DataRowView
+        Dim huidig As Integer = CurrentCellAddress.Y
+        If Not opMono OrElse huidig < 0 OrElse huidig >= Rows.Count Then Return Nothing
+        Dim rij As DataRowView = TryCast(Rows(huidig).DataBoundItem, DataRowView)
+        If rij Is Nothing OrElse Not rij.IsNew OrElse Not EndEdit() Then Return Nothing
+        For Each kolom As DataColumn In rij.Row.Table.Columns
+            If Not kolom.AllowDBNull AndAlso IsDBNull(rij(kolom.ColumnName)) Then Return rij
+        Next
+        Return Nothing
+    End Function
+
+    Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
+        Dim kolom As DataGridViewComboBoxColumn = Keuzekolom(e.ColumnIndex)
+        If kolom IsNot Nothing Then
+            Dim tekst As Object = Opzoeken(kolom, e.Value, kolom.ValueMember, kolom.DisplayMember)
+            If tekst IsNot Nothing Then e.Value = tekst
+        End If
+        MyBase.OnCellFormatting(e)
+    End Sub
+
+    Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+        Dim kolom As DataGridViewComboBoxColumn = Keuzekolom(e.ColumnIndex)
+        If kolom IsNot Nothing AndAlso e.RowIndex >= 0 Then
+            Dim cel As DataGridViewCell = Rows(e.RowIndex).Cells(e.ColumnIndex)
+            Dim waarde As Object = Opzoeken(kolom, cel.Value, kolom.DisplayMember, kolom.ValueMember)
+            If waarde IsNot Nothing Then cel.Value = waarde
+        End If
+        MyBase.OnCellValueChanged(e)
+    End Sub
+
+    Private Function Keuzekolom(ByVal index As Integer) As DataGridViewComboBoxColumn
+        If Not opMono OrElse index < 0 Then Return Nothing
+        Return TryCast(Columns(index), DataGridViewComboBoxColumn)
+    End Function
+
+    ''' <summary>The member naar of the item in the column's list whose member van holds waarde.</summary>
+    Private Shared Function Opzoeken(ByVal kolom As DataGridViewComboBoxColumn, ByVal waarde As Object, ByVal van As String, ByVal naar As String) As Object
+        For Each item As DataRowView In CType(kolom.DataSource, BindingSource)
+            If Object.Equals(item(van), waarde) Then Return item(naar)
+        Next
+        Return Nothing
+    End Function
+End Class
