@@ -25,7 +25,7 @@ fi
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:99
   if [ ! -S /tmp/.X11-unix/X99 ]; then
-    Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+    Xvfb :99 -screen 0 1600x1200x24 >/dev/null 2>&1 &
     sleep 2
   fi
 fi

@@ -13,6 +13,19 @@ Public Class gegevensraster
     Private opnieuwOpbouwen As Boolean
     Private nieuweCel As New Point(-1, -1)
 
+    ''' <summary>
+    ''' A grid that does not show a value its rows need, such as the hidden teller of the scans, can
+    ''' never complete a new row; on Mono it shows none, as a value set in that row would fail there.
+    ''' </summary>
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        Dim lijst As BindingSource = TryCast(DataSource, BindingSource)
+        If Not opMono OrElse lijst Is Nothing OrElse Not TypeOf lijst.List Is DataView Then Return
+        For Each kolom As DataColumn In CType(lijst.List, DataView).Table.Columns
+            If Not kolom.AllowDBNull AndAlso Not Columns.Cast(Of DataGridViewColumn).Any(Function(k) k.Visible AndAlso k.DataPropertyName = kolom.ColumnName) Then AllowUserToAddRows = False
+        Next
+    End Sub
+
     Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
         Dim lijst As BindingSource = TryCast(DataSource, BindingSource)
         If Not opMono OrElse lijst Is Nothing Then
