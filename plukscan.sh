@@ -9,8 +9,9 @@ set -euo pipefail
 root=$(cd "$(dirname "$0")" && pwd)
 prog="$root/src/bin/Debug/net48"
 
-# Debian's packages: Mono, SQLite, a display, the printer, the help viewer and the Dutch locale.
-pakketten="mono-complete libmono-sqlite4.0-cil sqlite3 xvfb cups printer-driver-cups-pdf xchm locales"
+# Debian's packages: Mono, SQLite, a display with a window manager, the printer, the help viewer,
+# a web browser for the maker's address, and the Dutch locale.
+pakketten="mono-complete libmono-sqlite4.0-cil sqlite3 xvfb openbox cups printer-driver-cups-pdf xchm dillo locales"
 ontbreekt=$(for p in $pakketten; do dpkg -s "$p" >/dev/null 2>&1 || echo "$p"; done)
 if [ -n "$ontbreekt" ]; then
   apt-get update
@@ -21,12 +22,13 @@ if ! locale -a | grep -qx 'nl_NL.utf8'; then
   locale-gen >/dev/null
 fi
 
-# Xvfb where there is no display.
+# Xvfb, with openbox for the windows' title bars, where there is no display.
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:99
   if [ ! -S /tmp/.X11-unix/X99 ]; then
     Xvfb :99 -screen 0 1600x1200x24 >/dev/null 2>&1 &
     sleep 2
+    openbox >/dev/null 2>&1 &
   fi
 fi
 
@@ -46,6 +48,15 @@ dotnet build "$root/stubs/registratieserver/registratieserver.vbproj" -nologo -v
 mkdir -p "$prog/C:/plukscan"
 [ -f "$prog/C:/plukscan/plukscan.mdb" ] || sqlite3 "$prog/C:/plukscan/plukscan.mdb" < "$root/src/plukscan.sql"
 cp "$prog/AG_load.exe" "$prog/C:/plukscan/"
+chmod +x "$prog/C:/plukscan/AG_load.exe"
+# Mono starts a program by its path as written, without MONO_IOMAP: the Windows path is a link.
+ln -sfn 'C:/plukscan/AG_load.exe' "$prog"/'C:\plukscan\AG_load.exe'
+
+# Mono 6.8 opens a web address only as a program of that name, never through a browser: the
+# registration form's link is one that starts the browser.
+mkdir -p "$prog/http:"
+printf '#!/bin/sh\nexec x-www-browser http://www.Jalvolor.example\n' > "$prog/http:/www.Jalvolor.example"
+chmod +x "$prog/http:/www.Jalvolor.example"
 
 # The registration server's stand-in on this machine's loopback address.
 if ! pgrep -f registratieserver.exe >/dev/null; then
