@@ -42,21 +42,24 @@ sleutel=/etc/mono/registry/LocalMachine/hardware/devicemap/serialcomm
 mkdir -p "$sleutel"
 printf '<values>\n<value name="\\Device\\Serial0" type="string">COM1</value>\n</values>\n' > "$sleutel/values.xml"
 
-# Build, then the C: folder with the database and the scanner program loader.
+# Lays out a built program folder: the C: folder with the database and the scanner program loader.
+inrichten() {
+  local map="$1"
+  mkdir -p "$map/C:/plukscan" "$map/http:"
+  [ -f "$map/C:/plukscan/plukscan.mdb" ] || sqlite3 "$map/C:/plukscan/plukscan.mdb" < "$root/src/plukscan.sql"
+  cp "$map/AG_load.exe" "$map/C:/plukscan/"
+  chmod +x "$map/C:/plukscan/AG_load.exe"
+  # Mono starts a program by its path as written, without MONO_IOMAP: the Windows path is a link.
+  ln -sfn 'C:/plukscan/AG_load.exe' "$map"/'C:\plukscan\AG_load.exe'
+  # Mono 6.8 opens a web address only as a program of that name, never through a browser: the
+  # registration form's link is one that starts the browser.
+  printf '#!/bin/sh\nexec x-www-browser http://www.Jalvolor.example\n' > "$map/http:/www.Jalvolor.example"
+  chmod +x "$map/http:/www.Jalvolor.example"
+}
+
 dotnet build "$root/src/plukscan2011.vbproj" -nologo -v q
 dotnet build "$root/stubs/registratieserver/registratieserver.vbproj" -nologo -v q
-mkdir -p "$prog/C:/plukscan"
-[ -f "$prog/C:/plukscan/plukscan.mdb" ] || sqlite3 "$prog/C:/plukscan/plukscan.mdb" < "$root/src/plukscan.sql"
-cp "$prog/AG_load.exe" "$prog/C:/plukscan/"
-chmod +x "$prog/C:/plukscan/AG_load.exe"
-# Mono starts a program by its path as written, without MONO_IOMAP: the Windows path is a link.
-ln -sfn 'C:/plukscan/AG_load.exe' "$prog"/'C:\plukscan\AG_load.exe'
-
-# Mono 6.8 opens a web address only as a program of that name, never through a browser: the
-# registration form's link is one that starts the browser.
-mkdir -p "$prog/http:"
-printf '#!/bin/sh\nexec x-www-browser http://www.Jalvolor.example\n' > "$prog/http:/www.Jalvolor.example"
-chmod +x "$prog/http:/www.Jalvolor.example"
+inrichten "$prog"
 
 # The registration server's stand-in on this machine's loopback address.
 if ! pgrep -f registratieserver.exe >/dev/null; then
@@ -66,8 +69,12 @@ fi
 export MONO_IOMAP=all LANG=nl_NL.UTF-8 MONO_HELP_VIEWER=xchm
 if [ "${1:-}" = test ]; then
   dotnet build "$root/tests/plukscan2011.Tests.vbproj" -nologo -v q
+  inrichten "$root/tests/bin/Debug/net48"
   cd "$root/tests/bin/Debug/net48"
-  exec mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" plukscan2011.Tests.dll -parallel none
+  runner="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+  # The tests keep their settings in a home of their own; cups-pdf writes into the user's own.
+  export PLUKSCAN_PDF="$(getent passwd "$(id -un)" | cut -d: -f6)/PDF"
+  HOME=$(mktemp -d) exec mono "$runner" plukscan2011.Tests.dll -noshadow -parallel none
 fi
 cd "$prog"
 exec mono plukscan2011.exe
