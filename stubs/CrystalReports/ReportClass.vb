@@ -8,12 +8,13 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         Inherits System.ComponentModel.Component
 
         Private gegevens As System.Data.DataTable
+        Private regels As String()
 
         Public Overridable Property ResourceName As String
 
         Public ReadOnly Property Titel As String
             Get
-                Return Definitie("titel")
+                Return Waarde("titel")
             End Get
         End Property
 
@@ -25,24 +26,30 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         Public Function Rijen() As System.Data.DataTable
             If gegevens Is Nothing Then
                 gegevens = New System.Data.DataTable()
-                Using verbinding As New Mono.Data.Sqlite.SqliteConnection(Definitie("database"))
-                    Call New Mono.Data.Sqlite.SqliteDataAdapter(Definitie("select"), verbinding).Fill(gegevens)
+                Using verbinding As New Mono.Data.Sqlite.SqliteConnection(Waarde("database"))
+                    Dim opdracht As String = String.Join(vbLf, Array.FindAll(Definitie(), Function(r) Not r.StartsWith("titel:") AndAlso Not r.StartsWith("database:")))
+                    Call New Mono.Data.Sqlite.SqliteDataAdapter(opdracht, verbinding).Fill(gegevens)
                 End Using
             End If
             Return gegevens
         End Function
 
-        ''' <summary>Returns the value of a "naam: waarde" line; "select" returns the rest of the text.</summary>
-        Private Function Definitie(ByVal naam As String) As String
-            Dim assembly As System.Reflection.Assembly = [GetType]().Assembly
-            Dim bron As String = Array.Find(assembly.GetManifestResourceNames(), Function(n) n = ResourceName OrElse n.EndsWith("." & ResourceName))
-            Dim regels As New List(Of String)
-            Using lezer As New System.IO.StreamReader(assembly.GetManifestResourceStream(bron))
-                regels.AddRange(lezer.ReadToEnd().Split({vbCrLf, vbLf}, StringSplitOptions.None))
-            End Using
+        ''' <summary>The lines of the definition, read once from the resource that ResourceName names.</summary>
+        Private Function Definitie() As String()
+            If regels Is Nothing Then
+                Dim assembly As System.Reflection.Assembly = [GetType]().Assembly
+                Dim bron As String = Array.Find(assembly.GetManifestResourceNames(), Function(n) n = ResourceName OrElse n.EndsWith("." & ResourceName))
+                Using lezer As New System.IO.StreamReader(assembly.GetManifestResourceStream(bron))
+                    regels = lezer.ReadToEnd().Split({vbCrLf, vbLf}, StringSplitOptions.None)
+                End Using
+            End If
+            Return regels
+        End Function
+
+        ''' <summary>The value of the definition's line "naam: waarde".</summary>
+        Private Function Waarde(ByVal naam As String) As String
             Dim kop As String = naam & ":"
-            If naam = "select" Then Return String.Join(vbLf, regels.FindAll(Function(r) Not r.StartsWith("titel:") AndAlso Not r.StartsWith("database:")))
-            Return regels.Find(Function(r) r.StartsWith(kop)).Substring(kop.Length).Trim()
+            Return Array.Find(Definitie(), Function(r) r.StartsWith(kop)).Substring(kop.Length).Trim()
         End Function
     End Class
 
