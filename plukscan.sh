@@ -25,9 +25,11 @@ fi
 # Xvfb, with openbox for the windows' title bars, where there is no display.
 if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:99
-  if [ ! -S /tmp/.X11-unix/X99 ]; then
+  if ! pgrep -f 'Xvfb :99' >/dev/null; then
+    # A socket or lock left by an earlier Xvfb that no longer runs would stop a new one.
+    rm -f /tmp/.X99-lock /tmp/.X11-unix/X99
     Xvfb :99 -screen 0 1600x1200x24 >/dev/null 2>&1 &
-    sleep 2
+    for i in $(seq 100); do [ -S /tmp/.X11-unix/X99 ] && break; sleep 0.2; done
     openbox >/dev/null 2>&1 &
   fi
 fi
