@@ -17,6 +17,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
         Private ReadOnly titel As New Label()
         Private ReadOnly raster As New DataGridView()
         Private rapport As CrystalDecisions.CrystalReports.Engine.ReportClass
+        Private afdrukregels As List(Of String())
         Private afdrukregel As Integer
 
         Public Sub New()
@@ -102,6 +103,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
             Using document As New System.Drawing.Printing.PrintDocument()
                 document.DocumentName = titel.Text
                 document.PrintController = New System.Drawing.Printing.StandardPrintController()
+                afdrukregels = Tabel()
                 afdrukregel = 0
                 AddHandler document.PrintPage, AddressOf DrukPagina
                 document.Print()
@@ -109,7 +111,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
         End Sub
 
         Private Sub DrukPagina(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
-            Dim regels As List(Of String()) = Tabel()
+            Dim regels As List(Of String()) = afdrukregels
             Dim y As Single = e.MarginBounds.Top
             If afdrukregel = 0 Then
                 e.Graphics.DrawString(titel.Text, titel.Font, Brushes.Black, e.MarginBounds.Left, y)
