@@ -22,7 +22,7 @@ Public Class frmmain
         ' The COM port comes from the VB registry settings under plukscan/instellingen, which the
         ' settings form presumably maintains.
         compoort = GetSetting("plukscan", "instellingen", "compoort", "")
-        If compoort = "" Then MsgBox("Stel compoort in A.U.B.", vbExclamation)
+        If compoort = "" Then MsgBox("Stel compoort in A.U.B.", vbExclamation) : Exit Sub
 
         antwoord = MsgBox("Om gegevens te uploaden selecteerd u   (2)Upload   op het apparaat.    Doorgaan ?", vbOKCancel + vbInformation, "Upload gegevens van apparaat naar Plukscan")
 
@@ -33,8 +33,7 @@ Public Class frmmain
         'controleer of compoort aangesloten is
 
         If compoortaanwezig(compoort) = False Then
-            ' Str needs a numeric port setting, so the port must be stored as a number for this
-            ' message and the command line below.
+            ' Str needs a numeric port setting; an empty one has already ended the import above.
             MsgBox("Com poort " & Str(compoort) & " is niet aanwezig sluit craddle aan op u systeem of controleer compoort")
         Else
 

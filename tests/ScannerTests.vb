@@ -32,12 +32,14 @@ Public Class ScannerTests
         Assert.Contains(Meldingen, Function(m) m.EndsWith("is not valid and will be skipped."))
     End Sub
 
-    <Fact>
-    Public Sub Een_poort_die_er_niet_is_wordt_gemeld()
-        SaveSetting("plukscan", "instellingen", "compoort", "2")
+    <Theory>
+    <InlineData("2", "Com poort  2 is niet aanwezig sluit craddle aan op u systeem of controleer compoort")>
+    <InlineData("", "Stel compoort in A.U.B.")>
+    Public Sub Een_poort_die_er_niet_is_of_niet_is_ingesteld_wordt_gemeld(ByVal poort As String, ByVal melding As String)
+        SaveSetting("plukscan", "instellingen", "compoort", poort)
         Scanner("1,18-12-2026 08:15:00,P#P01,W#W01,N#105,F#F01,A#4,R#17")
         Uitlezen()
-        Assert.Contains("Com poort  2 is niet aanwezig sluit craddle aan op u systeem of controleer compoort", Meldingen)
+        Assert.Equal(melding, Meldingen.Last())
         Assert.Equal(0L, Sql("SELECT COUNT(*) FROM plukscan").Rows(0)(0))
     End Sub
 
