@@ -71,30 +71,92 @@ Public Class gegevensraster
     ''' <summary>
     ''' A new row that still misses a value it needs is not committed when the cell moves on, as
     ''' Windows starts no row before something is typed in it: the cell stays in it when it is to move
-    ''' down, and the row is dropped when the cell moves up to the rows above.
+    ''' down, and the row is dropped when the cell moves up to the rows above. A row that its table
+    ''' refuses otherwise, as one that repeats a key, keeps the cell, and the refusal goes to DataError.
     ''' </summary>
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
-        Dim rij As DataRowView = If(rowIndex <> CurrentCellAddress.Y, OnvolledigeNieuweRij(), Nothing)
+        If WaardeGeweigerd() Then Return False
+        Dim vorige As Point = CurrentCellAddress
+        Dim rij As DataRowView = If(rowIndex <> vorige.Y, OnvolledigeNieuweRij(), Nothing)
         If rij IsNot Nothing Then
-            If rowIndex > CurrentCellAddress.Y Then Return False
+            If rowIndex > vorige.Y Then Return False
             rij.CancelEdit()
         End If
-        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        Try
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        Catch ex As DataException
+            OnDataError(False, New DataGridViewDataErrorEventArgs(ex, vorige.X, vorige.Y, DataGridViewDataErrorContexts.Commit))
+            MyBase.SetCurrentCellAddressCore(vorige.X, vorige.Y, setAnchorCellAddress, False, False)
+            Return False
+        End Try
     End Function
 
-    ''' <summary>Such a row is dropped too when the grid loses the focus.</summary>
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        If Not WaardeGeweigerd() Then MyBase.OnMouseDown(e)
+    End Sub
+
+    ''' <summary>
+    ''' A new row that its table refuses is dropped when the grid loses the focus, after the value the
+    ''' cell can't take; another one is committed. The control that gets the focus while the cell's
+    ''' editor is hidden has, on Mono, none, so no key reaches it: it gets it once the move is done.
+    ''' </summary>
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
-        Dim rij As DataRowView = OnvolledigeNieuweRij()
-        If rij IsNot Nothing Then rij.CancelEdit()
+        If opMono AndAlso IsCurrentCellInEditMode Then BeginInvoke(New MethodInvoker(AddressOf FocusDoorgeven))
+        If WaardeGeweigerd() Then CancelEdit()
+        Dim rij As DataRowView = NieuweRij()
+        If rij IsNot Nothing AndAlso EndEdit(DataGridViewDataErrorContexts.LeaveControl) Then
+            Try
+                rij.EndEdit()
+            Catch ex As DataException
+                rij.CancelEdit()
+            End Try
+        End If
         MyBase.OnLeave(e)
     End Sub
 
-    ''' <summary>The current row, on Mono, when it is a new row that misses a value it needs.</summary>
-    Private Function OnvolledigeNieuweRij() As DataRowView
+    Private Sub FocusDoorgeven()
+        Dim venster As Form = FindForm()
+        If venster IsNot Nothing AndAlso venster Is Form.ActiveForm AndAlso venster.ActiveControl IsNot Nothing AndAlso Not venster.ActiveControl.ContainsFocus Then venster.ActiveControl.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Whether the value typed in the cell, on Mono, is one it can't take. Mono's EndEdit then ends
+    ''' the edit of the whole row too, which a new row that misses a value refuses with an exception;
+    ''' here the value goes to DataError alone, as on Windows, and the cell stays in its edit, to be
+    ''' corrected or left with Escape.
+    ''' </summary>
+    Private Function WaardeGeweigerd() As Boolean
+        Return opMono AndAlso IsCurrentCellInEditMode AndAlso Not CommitEdit(DataGridViewDataErrorContexts.Commit)
+    End Function
+
+    ''' <summary>
+    ''' Escape outside an edit drops a new row, as on Windows, and the cell moves up to the row above.
+    ''' Escape in an edit leaves the focus, on Mono, with the cell's hidden editor, where no key
+    ''' reaches the grid: it goes to the grid.
+    ''' </summary>
+    Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        Dim rij As DataRowView = If(e.KeyData = Keys.Escape AndAlso Not IsCurrentCellInEditMode, NieuweRij(), Nothing)
+        If rij IsNot Nothing Then
+            rij.CancelEdit()
+            CurrentCell = Rows(Math.Max(NewRowIndex - 1, 0)).Cells(CurrentCellAddress.X)
+            Return True
+        End If
+        ProcessDataGridViewKey = MyBase.ProcessDataGridViewKey(e)
+        If opMono AndAlso e.KeyData = Keys.Escape Then Focus()
+    End Function
+
+    ''' <summary>The current row, on Mono, when it is a new row of the list.</summary>
+    Private Function NieuweRij() As DataRowView
         Dim huidig As Integer = CurrentCellAddress.Y
         If Not opMono OrElse huidig < 0 OrElse huidig >= Rows.Count Then Return Nothing
         Dim rij As DataRowView = TryCast(Rows(huidig).DataBoundItem, DataRowView)
-        If rij Is Nothing OrElse Not rij.IsNew OrElse Not EndEdit() Then Return Nothing
+        Return If(rij IsNot Nothing AndAlso rij.IsNew, rij, Nothing)
+    End Function
+
+    ''' <summary>The current row, on Mono, when it is a new row that misses a value it needs.</summary>
+    Private Function OnvolledigeNieuweRij() As DataRowView
+        Dim rij As DataRowView = NieuweRij()
+        If rij Is Nothing OrElse Not EndEdit() Then Return Nothing
         For Each kolom As DataColumn In rij.Row.Table.Columns
             If Not kolom.AllowDBNull AndAlso IsDBNull(rij(kolom.ColumnName)) Then Return rij
         Next

@@ -53,6 +53,51 @@ Public Class KoppeltabellenTests
     End Sub
 
     <Fact>
+    Public Sub Een_waarde_die_de_kolom_niet_neemt_houdt_de_cel_vast_tot_ze_verbeterd_is()
+        Dim venster As frmkoppeltabelen = Koppeltabellen()
+        OpUI(Sub()
+                 Dim raster As DataGridView = venster.TabPerc_afdDataGridView
+                 raster.CurrentCell = raster.Rows(raster.NewRowIndex).Cells(2)
+             End Sub)
+        OpUI(Sub()
+                 Application.RaiseIdle(EventArgs.Empty)
+                 Dim raster As DataGridView = venster.TabPerc_afdDataGridView
+                 Dim rij As Integer = raster.CurrentCellAddress.Y
+                 raster.BeginEdit(True)
+                 raster.EditingControl.Text = "abc"
+                 raster.CurrentCell = raster.Rows(rij + 1).Cells(0)
+                 Assert.Equal(New Drawing.Point(2, rij), raster.CurrentCellAddress)
+                 Assert.Equal("abc", raster.EditingControl.Text)
+                 raster.EditingControl.Text = "700"
+                 raster.CurrentCell = raster.Rows(rij).Cells(0)
+                 raster.BeginEdit(True)
+                 raster.EditingControl.Text = "P03"
+                 raster.CurrentCell = raster.Rows(rij).Cells(1)
+                 venster.Butafsluiten.PerformClick()
+             End Sub)
+        Assert.Equal(700.0, Sql("SELECT oppervlakte FROM tabPerc_afd WHERE Percafd_ID = @p0", "P03").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Een_nieuwe_rij_met_een_bestaande_code_houdt_de_cel_vast_en_Escape_laat_haar_vallen()
+        Dim venster As frmkoppeltabelen = Koppeltabellen()
+        OpUI(Sub() venster.TabPerc_afdDataGridView.CurrentCell = venster.TabPerc_afdDataGridView.Rows(2).Cells(0))
+        OpUI(Sub()
+                 Application.RaiseIdle(EventArgs.Empty)
+                 Dim raster As DataGridView = venster.TabPerc_afdDataGridView
+                 raster.BeginEdit(True)
+                 raster.EditingControl.Text = "P01"
+                 raster.CurrentCell = raster.Rows(2).Cells(1)
+                 raster.CurrentCell = raster.Rows(0).Cells(1)
+                 Assert.Equal(New Drawing.Point(1, 2), raster.CurrentCellAddress)
+                 GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(raster, {New KeyEventArgs(Keys.Escape)})
+                 Assert.Equal(3, raster.Rows.Count)
+                 venster.Butafsluiten.PerformClick()
+             End Sub)
+        Assert.Equal(2L, Sql("SELECT COUNT(*) FROM tabPerc_afd").Rows(0)(0))
+    End Sub
+
+    <Fact>
     Public Sub Het_barcodevel_toont_titel_codes_en_omschrijvingen()
         Dim venster As frmkoppeltabelen = Koppeltabellen()
         Antwoorden.Enqueue(DialogResult.No)
