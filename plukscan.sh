@@ -30,7 +30,14 @@ if [ -z "${DISPLAY:-}" ]; then
     rm -f /tmp/.X99-lock /tmp/.X11-unix/X99
     Xvfb :99 -screen 0 1600x1200x24 >/dev/null 2>&1 &
     for i in $(seq 100); do [ -S /tmp/.X11-unix/X99 ] && break; sleep 0.2; done
-    openbox >/dev/null 2>&1 &
+    # Mono makes a TopMost form TopMost only once it is shown, and openbox then puts it under the
+    # window that has the focus; message boxes and dialogs may belong to the main window, under the
+    # TopMost forms. As on Windows, the windows the program opens come in front of its main window:
+    # openbox keeps them in its upper layer from the start (Mono's windows are those without class).
+    regels='<application type="normal"><layer>above</layer></application>'
+    regels="$regels"'<application class="" title="Plukscan*"><layer>normal</layer></application>'
+    sed "s|<applications>|&$regels|" /etc/xdg/openbox/rc.xml > /tmp/plukscan-openbox.xml
+    openbox --config-file /tmp/plukscan-openbox.xml >/dev/null 2>&1 &
   fi
 fi
 
@@ -55,7 +62,8 @@ inrichten() {
   ln -sfn 'C:/plukscan/AG_load.exe' "$map"/'C:\plukscan\AG_load.exe'
   # Mono 6.8 opens a web address only as a program of that name, never through a browser: the
   # registration form's link is one that starts the browser.
-  printf '#!/bin/sh\nexec x-www-browser http://www.Jalvolor.example\n' > "$map/http:/www.Jalvolor.example"
+  # It leaves the program folder first, where a browser would open this file for that address.
+  printf '#!/bin/sh\ncd /\nexec x-www-browser http://www.Jalvolor.example\n' > "$map/http:/www.Jalvolor.example"
   chmod +x "$map/http:/www.Jalvolor.example"
 }
 
