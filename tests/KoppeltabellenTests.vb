@@ -15,17 +15,20 @@ Public Class KoppeltabellenTests
         Return venster
     End Function
 
+    ''' <summary>
+    ''' Clicks the grid's new row in that column, and the grid idles before the typing, as for a user.
+    ''' </summary>
+    Private Sub NieuweRijAanklikken(ByVal raster As DataGridView, ByVal kolom As Integer)
+        OpUI(Sub() raster.CurrentCell = raster.Rows(raster.NewRowIndex).Cells(kolom))
+        OpUI(Sub() Application.RaiseIdle(EventArgs.Empty))
+    End Sub
+
     <Fact>
     Public Sub Afsluiten_bewaart_nieuwe_en_gewijzigde_rijen()
         Dim venster As frmkoppeltabelen = Koppeltabellen()
+        OpUI(Sub() venster.TabfustDataGridView.Rows(1).Cells(1).Value = "Kist half")
+        NieuweRijAanklikken(venster.TabfustDataGridView, 0)
         OpUI(Sub()
-                 Dim raster As DataGridView = venster.TabfustDataGridView
-                 raster.Rows(1).Cells(1).Value = "Kist half"
-                 raster.CurrentCell = raster.Rows(raster.NewRowIndex).Cells(0)
-             End Sub)
-        OpUI(Sub()
-                 ' The grid idles between the click and the typing, as for a user.
-                 Application.RaiseIdle(EventArgs.Empty)
                  Dim raster As DataGridView = venster.TabfustDataGridView
                  raster.CurrentRow.Cells(0).Value = "F03"
                  raster.CurrentRow.Cells(1).Value = "Krat"
@@ -40,12 +43,8 @@ Public Class KoppeltabellenTests
     <Fact>
     Public Sub Een_nieuwe_rij_zonder_code_wordt_niet_bewaard()
         Dim venster As frmkoppeltabelen = Koppeltabellen()
+        NieuweRijAanklikken(venster.TabwerkDataGridView, 0)
         OpUI(Sub()
-                 Dim raster As DataGridView = venster.TabwerkDataGridView
-                 raster.CurrentCell = raster.Rows(raster.NewRowIndex).Cells(0)
-             End Sub)
-        OpUI(Sub()
-                 Application.RaiseIdle(EventArgs.Empty)
                  venster.TabwerkDataGridView.CurrentCell = venster.TabwerkDataGridView.Rows(0).Cells(1)
                  venster.Butafsluiten.PerformClick()
              End Sub)
@@ -55,12 +54,8 @@ Public Class KoppeltabellenTests
     <Fact>
     Public Sub Een_waarde_die_de_kolom_niet_neemt_houdt_de_cel_vast_tot_ze_verbeterd_is()
         Dim venster As frmkoppeltabelen = Koppeltabellen()
+        NieuweRijAanklikken(venster.TabPerc_afdDataGridView, 2)
         OpUI(Sub()
-                 Dim raster As DataGridView = venster.TabPerc_afdDataGridView
-                 raster.CurrentCell = raster.Rows(raster.NewRowIndex).Cells(2)
-             End Sub)
-        OpUI(Sub()
-                 Application.RaiseIdle(EventArgs.Empty)
                  Dim raster As DataGridView = venster.TabPerc_afdDataGridView
                  Dim rij As Integer = raster.CurrentCellAddress.Y
                  raster.BeginEdit(True)
@@ -81,9 +76,8 @@ Public Class KoppeltabellenTests
     <Fact>
     Public Sub Een_nieuwe_rij_met_een_bestaande_code_houdt_de_cel_vast_en_Escape_laat_haar_vallen()
         Dim venster As frmkoppeltabelen = Koppeltabellen()
-        OpUI(Sub() venster.TabPerc_afdDataGridView.CurrentCell = venster.TabPerc_afdDataGridView.Rows(2).Cells(0))
+        NieuweRijAanklikken(venster.TabPerc_afdDataGridView, 0)
         OpUI(Sub()
-                 Application.RaiseIdle(EventArgs.Empty)
                  Dim raster As DataGridView = venster.TabPerc_afdDataGridView
                  raster.BeginEdit(True)
                  raster.EditingControl.Text = "P01"
