@@ -41,9 +41,11 @@ Public Class frminstellingen
             OutFile.WriteLine("2")
             OutFile.WriteLine("1")
             OutFile.Close()
-            ' With Wait set to False, Shell returns as soon as the loader starts, so the
-            ' keystrokes below go to whichever window has focus at that moment.
+            ' With Wait set to False, Shell returns as soon as the loader starts. The keystrokes
+            ' below wait until the loader waits for input, and go to its window.
             returnValue = Shell(strShell, vbHide, False, -1)
+            Process.GetProcessById(returnValue).WaitForInputIdle()
+            AppActivate(returnValue)
             SendKeys.Send("C")
             SendKeys.Send("{ENTER}")
 

@@ -9,10 +9,10 @@
 Public Class frmkoppeltabelen
 
     Private Sub TabPerc_afdBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPerc_afdBindingNavigatorSaveItem.Click
-        ' Only the plot/section binding source is ended here, so rows still being edited in the
-        ' other two grids stay pending for this save.
         Me.Validate()
         Me.TabPerc_afdBindingSource.EndEdit()
+        Me.TabfustBindingSource.EndEdit()
+        Me.TabwerkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
 
     End Sub

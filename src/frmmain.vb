@@ -77,7 +77,7 @@ Public Class frmmain
             Else
                 ' Lines are counted first because the count sets the progress-bar maximum in
                 ' schrijftxtdatanaardatabase. Every non-null line counts, blank ones included.
-                Dim sr As StreamReader = New StreamReader(My.Application.Info.DirectoryPath & "\plukscan.dat")
+                Dim sr As StreamReader = New StreamReader("plukscan.dat")
                 Do
                     comscanerdata = sr.ReadLine()
                     If comscanerdata IsNot Nothing Then lines = lines + 1
@@ -121,7 +121,7 @@ Public Class frmmain
         Dim scanteller As Long
 
         Using MyReader As New _
-        Microsoft.VisualBasic.FileIO.TextFieldParser(My.Application.Info.DirectoryPath & "\plukscan.dat")
+        Microsoft.VisualBasic.FileIO.TextFieldParser("plukscan.dat")
 
             With MyReader
                 .TextFieldType = FieldType.Delimited
@@ -183,8 +183,8 @@ Public Class frmmain
                             ' gives 17, and a non-numeric tail gives 0 instead of an error.
                             If (Microsoft.VisualBasic.Left(Currentfield, 2) = "R#") Then NewRow.rij_NR = Val(Microsoft.VisualBasic.Right(Currentfield, Len(Currentfield) - 2))
                             ' The worker number uses the last three characters through CShort.
-                            ' "N#105" gives 105, but a non-numeric tail throws, and only
-                            ' MalformedLineException is caught below.
+                            ' "N#105" gives 105, and a non-numeric tail throws, which skips the
+                            ' line below.
                             If (Microsoft.VisualBasic.Left(Currentfield, 2) = "N#") Then NewRow.plukker_NR = CShort(Microsoft.VisualBasic.Right(Currentfield, 3))
                             If (Microsoft.VisualBasic.Left(Currentfield, 2) = "A#") Then
                                 ' A bare "A#" with nothing after the prefix records zero crates.
@@ -200,12 +200,16 @@ Public Class frmmain
                             ' aantal fust registeren
 
                         Next
-                        ' The row is added only after all fields are processed. An exception other
-                        ' than a malformed line leaves this method before UpdateAll, and rows
-                        ' added so far stay unsaved in the dataset.
+                        ' The row is added only after all fields are processed, so a skipped line
+                        ' adds no row.
                         PlukscanDataSet.plukscan.Rows.Add(NewRow)
                     Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                         MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
+                    Catch ex As InvalidCastException
+                        ' A field that doesn't convert, such as "N#1X5" or a bad timestamp, skips
+                        ' its line too, and gives its teller number back.
+                        scanteller = scanteller - 1
+                        MsgBox("Line " & Join(currentRow, ",") & " is not valid and will be skipped.")
                     End Try
 
 
@@ -465,7 +469,7 @@ Public Class frmmain
             End If
             For a = 0 To PlukscanDataGridView.RowCount - 1
 
-                PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", a).Value = FormatDateTime(PlukscanDataGridView.Item("DatumtijdDataGridViewTextBoxColumn", a).Value, DateFormat.ShortDate) & " " & Dts
+                PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", a).Value = If(IsDate(Dts), FormatDateTime(PlukscanDataGridView.Item("DatumtijdDataGridViewTextBoxColumn", a).Value, DateFormat.ShortDate) & " " & Dts, "")
                 PlukscanDataGridView.Item("StoptijdDataGridViewTextBoxColumn", a).Style.BackColor = Color.Red
             Next a
 
@@ -499,6 +503,8 @@ Public Class frmmain
         Next a
         Me.Validate()
         Me.PlukscanBindingSource.EndEdit()
+        ' The values were set through the grid, whose current row may still be in an edit.
+        Me.PlukscanBindingSource1.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PlukscanDataSet)
     End Sub
 

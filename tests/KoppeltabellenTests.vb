@@ -41,6 +41,17 @@ Public Class KoppeltabellenTests
     End Sub
 
     <Fact>
+    Public Sub De_opslaanknop_bewaart_ook_werk_en_fust()
+        Dim venster As frmkoppeltabelen = Koppeltabellen()
+        OpUI(Sub()
+                 venster.TabwerkDataGridView.Rows(0).Cells(1).Value = "Oogsten"
+                 venster.TabfustDataGridView.Rows(0).Cells(1).Value = "Kist"
+                 venster.TabPerc_afdBindingNavigatorSaveItem.PerformClick()
+             End Sub)
+        Assert.Equal({"Oogsten", "Kist"}, {Sql("SELECT [werk omschrijving] FROM tabwerk").Rows(0)(0), Sql("SELECT omschrijving FROM tabfust WHERE fust_ID = 'F01'").Rows(0)(0)})
+    End Sub
+
+    <Fact>
     Public Sub Een_nieuwe_rij_zonder_code_wordt_niet_bewaard()
         Dim venster As frmkoppeltabelen = Koppeltabellen()
         NieuweRijAanklikken(venster.TabwerkDataGridView, 0)

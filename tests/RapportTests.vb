@@ -68,11 +68,24 @@ Public Class RapportTests
                      Sql("SELECT stoptijd FROM plukscan ORDER BY teller").Rows.Cast(Of DataRow).Select(Function(r) Convert.ToString(r(0))))
     End Sub
 
+    ''' <summary>A start time that is no time is left out, as the message says.</summary>
+    <Theory>
+    <InlineData("07:00", "KG per uur;7|62|2|31;9|50|3|16,67")>
+    <InlineData("7 uur", "KG per uur;7|62|1|12;9|50|1,5|8,33")>
+    Public Sub KG_per_uur_met_begintijd_laat_de_groep_om_die_tijd_beginnen(ByVal begintijd As String, ByVal rapport As String)
+        SaveSetting("plukscan", "instellingen", "begintijdgebruikenvoorkgberekening", True)
+        SaveSetting("plukscan", "instellingen", "begintijdgroep", begintijd)
+        Assert.Equal(rapport.Split(";"c), Me.Rapport(Function(v) v.butkgperuur))
+    End Sub
+
     <Fact>
-    Public Sub KG_per_uur_met_begintijd_laat_de_groep_om_die_tijd_beginnen()
+    Public Sub KG_per_uur_na_het_uitlezen_bewaart_ook_de_begintijd_van_de_eerste_rij()
         SaveSetting("plukscan", "instellingen", "begintijdgebruikenvoorkgberekening", True)
         SaveSetting("plukscan", "instellingen", "begintijdgroep", "07:00")
-        Assert.Equal({"KG per uur", "7|62|2|31", "9|50|3|16,67"}, Rapport(Function(v) v.butkgperuur))
+        Scanner("1,18-12-2026 10:30:00,P#P02,W#W01,N#011,F#F02,A#1,R#5")
+        OpUI(Sub() venster.but.PerformClick())
+        Rapport(Function(v) v.butkgperuur)
+        Assert.Equal("18-12-2026 07:00:00", Convert.ToString(Sql("SELECT stoptijd FROM plukscan WHERE teller = 1").Rows(0)(0)))
     End Sub
 
     <Fact>

@@ -22,10 +22,12 @@ Public Class ScannerTests
         Assert.Contains("Als gegevens goed zijn ingelezen moet u de gegevens in het apparaat wissen (1) All data", Meldingen)
     End Sub
 
-    <Fact>
-    Public Sub Een_onleesbare_regel_wordt_overgeslagen_zonder_teller()
+    <Theory>
+    <InlineData("1,""18-12-2026 08:20:00""x,P#P01")>
+    <InlineData("1,18-12-2026 08:20:00,P#P01,W#W01,N#1X5,F#F01,A#3,R#17")>
+    Public Sub Een_onleesbare_regel_wordt_overgeslagen_zonder_teller(ByVal regel As String)
         Scanner("1,18-12-2026 08:15:00,P#P01,W#W01,N#105,F#F01,A#4,R#17",
-                "1,""18-12-2026 08:20:00""x,P#P01",
+                regel,
                 "1,18-12-2026 08:25:00,P#P01,W#W01,N#105,F#F01,A#3,R#17")
         Uitlezen()
         Assert.Equal({1L, 2L}, Sql("SELECT teller FROM plukscan ORDER BY teller").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))))
