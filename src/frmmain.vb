@@ -26,8 +26,8 @@ Public Class frmmain
 
         antwoord = MsgBox("Om gegevens te uploaden selecteerd u   (2)Upload   op het apparaat.    Doorgaan ?", vbOKCancel + vbInformation, "Upload gegevens van apparaat naar Plukscan")
 
-        ' MsgBox returns 1 (vbOK) only for OK, so Cancel or closing the box ends the import here.
-        If antwoord <> 1 Then Exit Sub
+        ' MsgBox returns vbOK only for OK, so Cancel or closing the box ends the import here.
+        If antwoord <> vbOK Then Exit Sub
 
 
         'controleer of compoort aangesloten is
@@ -52,9 +52,9 @@ Public Class frmmain
             ' The reader program gets the output file name, the port and a fixed argument list as
             ' one comma-separated argument string.
             Commandline = My.Application.Info.DirectoryPath & "\Data_Read.exe plukscan.dat,2," & (Str(compoort) & ",1,1,1,1,1,0,0,0,2,2")
-            ' Style 0 hides the window, Wait=True blocks this thread until the program exits, and
+            ' vbHide hides the window, Wait=True blocks this thread until the program exits, and
             ' timeout -1 waits without limit.
-            Result = Shell(Commandline, 0, True, -1)
+            Result = Shell(Commandline, vbHide, True, -1)
             Application.DoEvents()
 
 
@@ -250,11 +250,10 @@ Public Class frmmain
 
         Me.Text = Application.ProductName & " - " & bedrijfsnaam
         If GetSetting("plukscan", "instellingen", "rijnummerweergeven", False) = True Then
-            ' Column index 6 is the rij_NR column in the grid's designer column order, so this
-            ' setting shows or hides row numbers.
-            PlukscanDataGridView.Columns(6).Visible = True
+            ' This setting shows or hides the rij_NR column, as frminstellingen does on OK.
+            PlukscanDataGridView.Columns("RijNRDataGridViewTextBoxColumn").Visible = True
         Else
-            PlukscanDataGridView.Columns(6).Visible = False
+            PlukscanDataGridView.Columns("RijNRDataGridViewTextBoxColumn").Visible = False
         End If
         ' The date of the last start is kept in the registry. If it lies after today, the form is
         ' closed.
@@ -487,7 +486,7 @@ Public Class frmmain
         ' third gets 09:10.
         For a = 0 To PlukscanDataGridView.RowCount - 1
             ParmB = PlukscanDataGridView.Item("PlukkerNRDataGridViewTextBoxColumn", a).Value
-            ParmA = PlukscanDataGridView.Item(1, a).Value
+            ParmA = PlukscanDataGridView.Item("DatumtijdDataGridViewTextBoxColumn", a).Value
 
             For I = a + 1 To PlukscanDataGridView.RowCount - 1
 

@@ -24,8 +24,7 @@ Public Class frmregistratie
             ' The return code is the year times the number Val reads from the C volume serial, cut
             ' to its last eight characters: a product of 248219616 shows as "48219616", and a
             ' shorter product shows in full.
-            Dim codejaar As String = Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Year(Now) * Val(beveiliging.GetVolumeSN("C")), 8)
-            lblreturncode.Text = codejaar
+            lblreturncode.Text = Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Year(Now) * Val(beveiliging.GetVolumeSN("C")), 8)
             If txtBedrijfsnaam.Text = "Niet geregistreerd ( Demo )." Then
                 probeerversie = True
             Else
@@ -77,8 +76,8 @@ Public Class frmregistratie
         If txtBedrijfsnaam.Text <> "Niet geregistreerd." Then
             If beveiliging.beveiligingcontrole(txtBedrijfsnaam.Text, programmacode, Val(txtregistratiecode.Text)) = False Then
                 intresult = MsgBox("Toegangs code komt niet overeen met bedrijfsnaam.       Nog eens proberen", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.DefaultButton1 + MsgBoxStyle.YesNo)
-                ' 6 is the Yes answer: the user retries, and nothing is saved or closed.
-                If intresult = 6 Then Exit Sub
+                ' On Yes the user retries, and nothing is saved or closed.
+                If intresult = MsgBoxResult.Yes Then Exit Sub
                 ' From February on, a failed check resets the name to the demo text, which is then
                 ' saved; in January the typed name is kept.
                 If Month(Now) > 1 Then txtBedrijfsnaam.Text = "Niet geregistreerd ( Demo )."
