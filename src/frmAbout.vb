@@ -4,7 +4,7 @@
 ''' </summary>
 Public NotInheritable Class frmAbout
 
-    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set the title of the form.
         Dim applicationTitle As String
         ' Uses the assembly name without its extension when no title is set, so the caption still
@@ -29,10 +29,7 @@ Public NotInheritable Class frmAbout
     End Sub
 
 
-    ''' <summary>
-    ''' Wired to butok through Handles, so this is the handler that closes the form on OK.
-    ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles butok.Click
+    Private Sub butok_Click(sender As Object, e As EventArgs) Handles butok.Click
         Me.Close()
     End Sub
 End Class
