@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 3, 4 and 6 on the main window: editing the scan table (an edit saved at once, delete and
+''' The main window: editing the scan table (an edit saved at once, delete and
 ''' save, the error message), Alles wissen and Opslaan als.
 ''' </summary>
 Public Class HoofdvensterTests

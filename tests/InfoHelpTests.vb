@@ -1,4 +1,4 @@
-''' <summary>Job 10: Info shows the program's version, Help opens the help file in the viewer.</summary>
+''' <summary>Info shows the program's version, Help opens the help file in the viewer.</summary>
 Public Class InfoHelpTests
     Inherits Proef
 

@@ -1,4 +1,4 @@
-''' <summary>Job 8, Instellingen: the settings and the install of a scan program in the scanner.</summary>
+''' <summary>Instellingen: the settings and the install of a scan program in the scanner.</summary>
 Public Class InstellingenTests
     Inherits Proef
 

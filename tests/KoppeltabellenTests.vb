@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 7, Koppel tabellen: the three tables are edited and saved, and the barcode sheets show and
+''' Koppel tabellen: the three tables are edited and saved, and the barcode sheets show and
 ''' print their codes and descriptions.
 ''' </summary>
 Public Class KoppeltabellenTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 5 and the viewer of job 10: each report button shows rows computed from the scans, the trial
+''' The reports and their viewer: each report button shows rows computed from the scans, the trial
 ''' hides the viewer's own export and print buttons, and Opslaan als Excel bestand writes the rows.
 ''' Two workers pick in two plots with crates of 12,5 and 6 kg.
 ''' </summary>

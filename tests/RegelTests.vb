@@ -1,4 +1,4 @@
-''' <summary>The rules the jobs rest on: the licence check and the cradle's port.</summary>
+''' <summary>The rules the program rests on: the licence check and the cradle's port.</summary>
 Public Class RegelTests
 
     <Fact>

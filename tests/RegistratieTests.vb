@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 9, Registratie: the form's values, the refusal of a code that does not fit, Code opvragen
+''' Registratie: the form's values, the refusal of a code that does not fit, Code opvragen
 ''' with the registration server, which refuses, and the link to the maker.
 ''' </summary>
 Public Class RegistratieTests

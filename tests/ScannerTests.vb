@@ -1,4 +1,4 @@
-''' <summary>Job 2, Scanner uitlezen: the port, the stand-in scanner, the trial limit and the import.</summary>
+''' <summary>Scanner uitlezen: the port, the stand-in scanner, the trial limit and the import.</summary>
 Public Class ScannerTests
     Inherits Proef
 

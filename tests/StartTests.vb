@@ -1,4 +1,4 @@
-''' <summary>Job 1, the start: the scan table, the title, the row column and the start-date check.</summary>
+''' <summary>The start: the scan table, the title, the row column and the start-date check.</summary>
 Public Class StartTests
     Inherits Proef
 
